@@ -4,8 +4,6 @@ Partial Public Class Form1
     Protected Friend WithEvents Clear As System.Windows.Forms.Button
     Protected Friend WithEvents Top As System.Windows.Forms.Button
 
-    Declare Function GetTickCount Lib "Kernel32" () As Long
-
 
 #Region "Départ"
     'Depart
