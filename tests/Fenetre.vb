@@ -41,13 +41,17 @@ Friend Module Fenetre
         Return vus
     End Function
 
-    ''' <summary>Pumps the form's events until condition holds, for at most secondes.</summary>
+    ''' <summary>
+    ''' Runs the message loop, as the program does, until condition holds, for at most secondes.
+    ''' </summary>
     Function Attendre(ByVal condition As Func(Of Boolean), Optional ByVal secondes As Integer = 60) As Boolean
         Dim limite = DateTime.Now.AddSeconds(secondes)
-        While Not condition() AndAlso DateTime.Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        End While
+        Dim boucle As New ApplicationContext()
+        Dim veille As New Timer With {.Interval = 20}
+        AddHandler veille.Tick, Sub() If condition() OrElse DateTime.Now > limite Then boucle.ExitThread()
+        veille.Start()
+        Application.Run(boucle)
+        veille.Dispose()
         Return condition()
     End Function
 

@@ -97,6 +97,12 @@ Public Class Form1Tests
             Assert.Equal("00:01:00", Lue(rang))
             rang += 1
         Next
+
+        f.Depart01.PerformClick()
+        f.XB2.PerformClick()
+        Assert.Equal("00:01:00", Lue(2))
+        Assert.Equal(Color.Gold, f.XB1.BackColor)
+        Assert.Equal(Color.WhiteSmoke, f.XB2.BackColor)
     End Sub
 
     <Fact>
@@ -139,6 +145,32 @@ Public Class Form1Tests
         f.Top.PerformClick()
         Assert.False(f.TopMost)
         Assert.Equal("Top", f.Top.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Countdown_RunsTheMainTimeDownToDashes()
+        Saisir(f, f.Seconde01, "3")
+        f.Depart01.PerformClick()
+        Assert.Equal("Pause", f.Depart01.Text)
+        Assert.True(Attendre(Function() f.Seconde01.Text = "02"))
+        Assert.True(Attendre(Function() Not f.Timer01.Enabled))
+        Assert.Equal("--:--:--", Lue(1))
+    End Sub
+
+    <Fact>
+    Public Sub PauseAndResume_KeepsTheRemainingSecondsAndCountsOn()
+        Saisir(f, f.Seconde01, "5")
+        f.Depart01.PerformClick()
+        Assert.True(Attendre(Function() f.Seconde01.Text = "03"))
+        f.Depart01.PerformClick()
+        Assert.Equal("Départ", f.Depart01.Text)
+        Attendre(Function() False, 1)
+        Assert.Equal("00:00:03", Lue(1))
+        Dim vus As New List(Of String)
+        AddHandler f.Seconde01.TextChanged, Sub() vus.Add(f.Seconde01.Text)
+        f.Depart01.PerformClick()
+        Assert.True(Attendre(Function() Not f.Timer01.Enabled))
+        Assert.Equal({"02", "01", "00", "--"}, vus)
     End Sub
 
 End Class
