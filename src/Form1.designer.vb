@@ -538,6 +538,10 @@ Partial Class Form1
         Me.TextBox13.Size = New System.Drawing.Size(180, 20)
         Me.TextBox13.TabIndex = 33
         '
+        'Timer01
+        '
+        Me.Timer01.Interval = 50
+        '
         'Dizieme
         '
         Me.Dizieme.Font = New System.Drawing.Font("Times New Roman", 30.0!)

@@ -158,6 +158,31 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub RowStages_TurnBlueThenRedThenEndAtTheirMoments()
+        Dim temps = New Dictionary(Of Integer, Integer) From {{2, 7}, {4, 6}, {5, 5}, {6, 4}, {7, 3}}
+        Dim vus As New List(Of String)
+        For rang = 2 To 7
+            Dim champ = Ligne(rang)(0)
+            AddHandler champ.ForeColorChanged, Sub() vus.Add(champ.Name & " " & champ.ForeColor.Name & " " & Lue(1) & "." & f.Dizieme.Text)
+        Next
+        Saisir(f, f.Alerte, "2")
+        Saisir(f, f.Lag, "1")
+        Saisir(f, f.Seconde01, "10")
+        For Each rang In temps.Keys
+            Saisir(f, Ligne(rang)(2), CStr(temps(rang)))
+        Next
+        f.Depart01.PerformClick()
+        Assert.True(Attendre(Function() Not f.Timer01.Enabled))
+        For Each rang In temps.Keys
+            Dim t = temps(rang)
+            Assert.Equal({"Blue " & (t + 2), "Red " & (t + 1), "Black " & t}, vus.Where(Function(v) v.StartsWith("Heure0" & rang)).Select(Function(v) v.Split(" "c)(1) & " " & CInt(v.Split(" "c)(2).Replace(":", "").Replace(".", "")) \ 10))
+            Assert.Equal("--:--:--", Lue(rang))
+        Next
+        Assert.Equal("00:00:00", Lue(3))
+        Assert.DoesNotContain(vus, Function(v) v.StartsWith("Heure03"))
+    End Sub
+
+    <Fact>
     Public Sub PauseAndResume_KeepsTheRemainingSecondsAndCountsOn()
         Saisir(f, f.Seconde01, "5")
         f.Depart01.PerformClick()
