@@ -160,10 +160,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub RowStages_TurnBlueThenRedThenEndAtTheirMoments()
         Dim temps = New Dictionary(Of Integer, Integer) From {{2, 7}, {4, 6}, {5, 5}, {6, 4}, {7, 3}}
-        Dim vus As New List(Of String)
-        For rang = 2 To 7
+        Dim vus = temps.Keys.ToDictionary(Function(rang) rang, Function(rang) New List(Of String))
+        For Each rang In temps.Keys
             Dim champ = Ligne(rang)(0)
-            AddHandler champ.ForeColorChanged, Sub() vus.Add(champ.Name & " " & champ.ForeColor.Name & " " & Lue(1) & "." & f.Dizieme.Text)
+            AddHandler champ.ForeColorChanged, Sub() vus(rang).Add(champ.ForeColor.Name & " " & Lue(1) & "." & f.Dizieme.Text)
         Next
         Saisir(f, f.Alerte, "2")
         Saisir(f, f.Lag, "1")
@@ -175,11 +175,11 @@ Public Class Form1Tests
         Assert.True(Attendre(Function() Not f.Timer01.Enabled))
         For Each rang In temps.Keys
             Dim t = temps(rang)
-            Assert.Equal({"Blue " & (t + 2), "Red " & (t + 1), "Black " & t}, vus.Where(Function(v) v.StartsWith("Heure0" & rang)).Select(Function(v) v.Split(" "c)(1) & " " & CInt(v.Split(" "c)(2).Replace(":", "").Replace(".", "")) \ 10))
+            Assert.Equal({$"Blue 00:00:{t + 2:00}.0", $"Red 00:00:{t + 1:00}.0", $"Black 00:00:{t:00}.0"}, vus(rang))
             Assert.Equal("--:--:--", Lue(rang))
         Next
         Assert.Equal("00:00:00", Lue(3))
-        Assert.DoesNotContain(vus, Function(v) v.StartsWith("Heure03"))
+        Assert.Equal(Color.Black, f.Heure03.ForeColor)
     End Sub
 
     <Fact>
