@@ -104,9 +104,10 @@ Partial Public Class Form1
 #Region "Timer01"
     Private Sub Timer01_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer01.Tick
         tock = GetTickCount()
-        ' Milliseconds since the last start, divided by 100, give elapsed tenths, rounded to the
-        ' nearest whole number when stored in the Long. For example, 2540 ms gives 25.
-        diff = Int(tock - tick) / 100
+        ' Milliseconds since the last start, kept modulo 2^32 across the tick count's wrap, divided
+        ' by 100, give elapsed tenths, rounded to the nearest whole number when stored in the Long.
+        ' For example, 2540 ms gives 25.
+        diff = Int((tock - tick) And &HFFFFFFFFL) / 100
 
         ' Lag and Alerte are typed in seconds and re-read on every tick, so edits take effect
         ' while running. Non-numeric text reads as 0.

@@ -10,11 +10,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Win32 GetTickCount gives milliseconds since Windows started. Windows keeps the count in 32
-    ''' bits, so it wraps to zero after about 49.7 days, and two readings taken across the wrap need
-    ''' care when subtracted.
+    ''' bits, so it wraps to zero after about 49.7 days, and the difference of two readings is
+    ''' taken modulo 2^32.
     ''' </summary>
     <DllImport("Kernel32", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
-    Public Shared Function GetTickCount() As Long
+    Public Shared Function GetTickCount() As UInteger
     End Function
 
     ''' <summary>
