@@ -16,14 +16,15 @@ Partial Public Class Form1
                 ' last pause.
                 If (compteurx2 > compteurx1 Or compteurx3 > compteurx1 Or compteurx4 > compteurx1 Or compteurx5 > compteurx1 Or compteurx6 > compteurx1 Or compteurx7 > compteurx1) Then MsgBox("Le temps le plus long doit être mis dans les champs supérieurs.") : Exit Sub
                 ' Times are in tenths: 36000 per hour, 600 per minute, 10 per second. An empty or
-                ' zero entry starts in state 3 and is skipped; the others restart at 0 so they
-                ' sound again.
-                If Val(Heure02.Text) * 36000 + Val(Minute02.Text) * 600 + Val(Seconde02.Text) * 10 = 0 Then ok2 = 3 Else ok2 = 0
-                If Val(Heure03.Text) * 36000 + Val(Minute03.Text) * 600 + Val(Seconde03.Text) * 10 = 0 Then ok3 = 3 Else ok3 = 0
-                If Val(Heure04.Text) * 36000 + Val(Minute04.Text) * 600 + Val(Seconde04.Text) * 10 = 0 Then ok4 = 3 Else ok4 = 0
-                If Val(Heure05.Text) * 36000 + Val(Minute05.Text) * 600 + Val(Seconde05.Text) * 10 = 0 Then ok5 = 3 Else ok5 = 0
-                If Val(Heure06.Text) * 36000 + Val(Minute06.Text) * 600 + Val(Seconde06.Text) * 10 = 0 Then ok6 = 3 Else ok6 = 0
-                If Val(Heure07.Text) * 36000 + Val(Minute07.Text) * 600 + Val(Seconde07.Text) * 10 = 0 Then ok7 = 3 Else ok7 = 0
+                ' zero entry starts in state 3 and is skipped; a skipped entry that now holds a time
+                ' restarts at 0. The others keep their state, so a stage paused after its alert still
+                ' gives its lag and end.
+                If Val(Heure02.Text) * 36000 + Val(Minute02.Text) * 600 + Val(Seconde02.Text) * 10 = 0 Then ok2 = 3 Else If ok2 = 3 Then ok2 = 0
+                If Val(Heure03.Text) * 36000 + Val(Minute03.Text) * 600 + Val(Seconde03.Text) * 10 = 0 Then ok3 = 3 Else If ok3 = 3 Then ok3 = 0
+                If Val(Heure04.Text) * 36000 + Val(Minute04.Text) * 600 + Val(Seconde04.Text) * 10 = 0 Then ok4 = 3 Else If ok4 = 3 Then ok4 = 0
+                If Val(Heure05.Text) * 36000 + Val(Minute05.Text) * 600 + Val(Seconde05.Text) * 10 = 0 Then ok5 = 3 Else If ok5 = 3 Then ok5 = 0
+                If Val(Heure06.Text) * 36000 + Val(Minute06.Text) * 600 + Val(Seconde06.Text) * 10 = 0 Then ok6 = 3 Else If ok6 = 3 Then ok6 = 0
+                If Val(Heure07.Text) * 36000 + Val(Minute07.Text) * 600 + Val(Seconde07.Text) * 10 = 0 Then ok7 = 3 Else If ok7 = 3 Then ok7 = 0
 
 
                 ' diff is measured from this start, which matches compteurx1 having been reset to
@@ -105,9 +106,9 @@ Partial Public Class Form1
     Private Sub Timer01_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer01.Tick
         tock = GetTickCount()
         ' Milliseconds since the last start, kept modulo 2^32 across the tick count's wrap, divided
-        ' by 100, give elapsed tenths, rounded to the nearest whole number when stored in the Long.
-        ' For example, 2540 ms gives 25.
-        diff = Int((tock - tick) And &HFFFFFFFFL) / 100
+        ' by 100 and rounded down, give elapsed tenths. For example, 2590 ms gives 25, so the
+        ' first tick after a start still shows the tenth it started on.
+        diff = Int(((tock - tick) And &HFFFFFFFFL) / 100)
 
         ' Lag and Alerte are typed in seconds and re-read on every tick, so edits take effect
         ' while running. Non-numeric text reads as 0.

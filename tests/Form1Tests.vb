@@ -184,18 +184,23 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PauseAndResume_KeepsTheRemainingSecondsAndCountsOn()
-        Saisir(f, f.Seconde01, "5")
+        Saisir(f, f.Alerte, "4")
+        Saisir(f, f.Lag, "2")
+        Saisir(f, f.Seconde01, "6")
+        Saisir(f, f.Seconde02, "1")
         f.Depart01.PerformClick()
         Assert.True(Attendre(Function() f.Seconde01.Text = "03"))
         f.Depart01.PerformClick()
         Assert.Equal("Départ", f.Depart01.Text)
         Attendre(Function() False, 1)
         Assert.Equal("00:00:03", Lue(1))
+        Assert.Equal(Color.Blue, f.Heure02.ForeColor)
         Dim vus As New List(Of String)
         AddHandler f.Seconde01.TextChanged, Sub() vus.Add(f.Seconde01.Text)
         f.Depart01.PerformClick()
         Assert.True(Attendre(Function() Not f.Timer01.Enabled))
         Assert.Equal({"02", "01", "00", "--"}, vus)
+        Assert.Equal("--:--:--", Lue(2))
     End Sub
 
 End Class
