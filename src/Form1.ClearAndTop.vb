@@ -166,7 +166,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XA5.Click
+    Private Sub XA5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XA5.Click
         ' The weighting can only change while route is 0, and otherwise the click is ignored. This
         ' matches the reset's condition.
         If (route = 0) Then
@@ -193,7 +193,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XB and participant 2's counter and weighting.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XB5.Click
+    Private Sub XB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XB5.Click
         If (route = 0) Then
             coeff2 = 5
             XB1.BackColor = Color.WhiteSmoke
@@ -210,7 +210,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XC and participant 3.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XC5.Click
+    Private Sub XC5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XC5.Click
         If (route = 0) Then
             coeff3 = 5
             XC1.BackColor = Color.WhiteSmoke
@@ -227,7 +227,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XD and participant 4.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XD5.Click
+    Private Sub XD5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XD5.Click
         If (route = 0) Then
             coeff4 = 5
             XD1.BackColor = Color.WhiteSmoke
@@ -244,7 +244,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XE and participant 5.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XE5.Click
+    Private Sub XE5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XE5.Click
         If (route = 0) Then
             coeff5 = 5
             XE1.BackColor = Color.WhiteSmoke
@@ -261,7 +261,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XF and participant 6.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XF5.Click
+    Private Sub XF5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XF5.Click
         If (route = 0) Then
             coeff6 = 5
             XF1.BackColor = Color.WhiteSmoke
@@ -278,7 +278,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This repeats the participant 1 handler for row XG and participant 7.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XG5.Click
+    Private Sub XG5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XG5.Click
         If (route = 0) Then
             coeff7 = 5
             XG1.BackColor = Color.WhiteSmoke

@@ -103,7 +103,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Timer01"
-    Private Sub Timer01_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer01.Tick
+    Private Sub Timer01_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer01.Tick
         tock = GetTickCount()
         ' Milliseconds since the last start, kept modulo 2^32 across the tick count's wrap, divided
         ' by 100 and rounded down, give elapsed tenths. For example, 2590 ms gives 25, so the
