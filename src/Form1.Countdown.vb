@@ -131,9 +131,9 @@ Partial Public Class Form1
         ' and 5 tenths, shown as 01:02:03 and 5. heure1 is a Byte, so the main time has to stay
         ' under 256 hours.
         heure1 = Int(temp / 36000)
-        temp = temp - Int((heure1 * 36000))
+        temp = temp - heure1 * 36000
         minute1 = Int(temp / 600)
-        temp = temp - Int((minute1 * 600))
+        temp = temp - minute1 * 600
         If temp < 0 Then temp = 0
         seconde1 = Int(temp / 10)
         temp = temp - (seconde1 * 10)

@@ -12,9 +12,9 @@ Partial Public Class Form1
         ' (36000) with 1265 left, then 2 minutes (1200) with 65 left, then 6 seconds with 5 tenths
         ' left. The fields read 01, 02 and 06.
         heure1 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure1 * 3600 * 10)
+        temp = temp - heure1 * 3600 * 10
         minute1 = Int(temp / (60 * 10))
-        temp = temp - Int(minute1 * 60 * 10)
+        temp = temp - minute1 * 60 * 10
         ' Keeps the remainder from going below zero, so the seconds value is never negative.
         If temp < 0 Then temp = 0
         seconde1 = Int(temp / 10)
@@ -38,9 +38,9 @@ Partial Public Class Form1
         ' counters 3 to 7.
         temp = compteurx2
         heure2 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure2 * 3600 * 10)
+        temp = temp - heure2 * 3600 * 10
         minute2 = Int(temp / (60 * 10))
-        temp = temp - Int(minute2 * 60 * 10)
+        temp = temp - minute2 * 60 * 10
         If temp < 0 Then temp = 0
         seconde2 = Int(temp / 10)
         temp = temp - seconde2 * 10
@@ -57,9 +57,9 @@ Partial Public Class Form1
 
         temp = compteurx3
         heure3 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure3 * 3600 * 10)
+        temp = temp - heure3 * 3600 * 10
         minute3 = Int(temp / (60 * 10))
-        temp = temp - Int(minute3 * 60 * 10)
+        temp = temp - minute3 * 60 * 10
         If temp < 0 Then temp = 0
         seconde3 = Int(temp / 10)
         temp = temp - seconde3 * 10
@@ -76,9 +76,9 @@ Partial Public Class Form1
 
         temp = compteurx4
         heure4 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure4 * 3600 * 10)
+        temp = temp - heure4 * 3600 * 10
         minute4 = Int(temp / (60 * 10))
-        temp = temp - Int(minute4 * 60 * 10)
+        temp = temp - minute4 * 60 * 10
         If temp < 0 Then temp = 0
         seconde4 = Int(temp / 10)
         temp = temp - seconde4 * 10
@@ -95,9 +95,9 @@ Partial Public Class Form1
 
         temp = compteurx5
         heure5 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure5 * 3600 * 10)
+        temp = temp - heure5 * 3600 * 10
         minute5 = Int(temp / (60 * 10))
-        temp = temp - Int(minute5 * 60 * 10)
+        temp = temp - minute5 * 60 * 10
         If temp < 0 Then temp = 0
         seconde5 = Int(temp / 10)
         temp = temp - seconde5 * 10
@@ -114,9 +114,9 @@ Partial Public Class Form1
 
         temp = compteurx6
         heure6 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure6 * 3600 * 10)
+        temp = temp - heure6 * 3600 * 10
         minute6 = Int(temp / (60 * 10))
-        temp = temp - Int(minute6 * 60 * 10)
+        temp = temp - minute6 * 60 * 10
         If temp < 0 Then temp = 0
         seconde6 = Int(temp / 10)
         temp = temp - seconde6 * 10
@@ -133,9 +133,9 @@ Partial Public Class Form1
 
         temp = compteurx7
         heure7 = Int(temp / (3600 * 10))
-        temp = temp - Int(heure7 * 3600 * 10)
+        temp = temp - heure7 * 3600 * 10
         minute7 = Int(temp / (60 * 10))
-        temp = temp - Int(minute7 * 60 * 10)
+        temp = temp - minute7 * 60 * 10
         If temp < 0 Then temp = 0
         seconde7 = Int(temp / 10)
         temp = temp - seconde7 * 10
